@@ -1,0 +1,564 @@
+Option Strict Off
+Option Explicit On 
+
+Partial Public Class Form1
+	Inherits System.Windows.Forms.Form
+
+#Region " Codice generato da Progettazione Windows Form "
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form1))
+        Me.StatusBar1 = New System.Windows.Forms.StatusBar
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.ListaUtenti = New System.Windows.Forms.ListBox
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.ListaNewsletter = New System.Windows.Forms.ListBox
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu
+        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MenuItem5 = New System.Windows.Forms.MenuItem
+        Me.MenuItem6 = New System.Windows.Forms.MenuItem
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.MenuItem3 = New System.Windows.Forms.MenuItem
+        Me.MenuItem4 = New System.Windows.Forms.MenuItem
+        Me.MenuItem7 = New System.Windows.Forms.MenuItem
+        Me.MenuItem9 = New System.Windows.Forms.MenuItem
+        Me.MenuItem10 = New System.Windows.Forms.MenuItem
+        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabPage2 = New System.Windows.Forms.TabPage
+        Me.nws_messaggio = New System.Windows.Forms.RichTextBox
+        Me.Button7 = New System.Windows.Forms.Button
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.Button6 = New System.Windows.Forms.Button
+        Me.nws_id = New System.Windows.Forms.TextBox
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.nws_oggetto = New System.Windows.Forms.TextBox
+        Me.nws_titolo = New System.Windows.Forms.TextBox
+        Me.nws_html = New System.Windows.Forms.RadioButton
+        Me.nws_testo = New System.Windows.Forms.RadioButton
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.Label26 = New System.Windows.Forms.Label
+        Me.opt_firma = New System.Windows.Forms.RichTextBox
+        Me.opt_mailsend = New System.Windows.Forms.TextBox
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.opt_inglese = New System.Windows.Forms.RadioButton
+        Me.opt_italiano = New System.Windows.Forms.RadioButton
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.opt_password = New System.Windows.Forms.TextBox
+        Me.opt_user = New System.Windows.Forms.TextBox
+        Me.opt_server = New System.Windows.Forms.TextBox
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.TabPage4 = New System.Windows.Forms.TabPage
+        Me.usr_id = New System.Windows.Forms.TextBox
+        Me.Label14 = New System.Windows.Forms.Label
+        Me.Label13 = New System.Windows.Forms.Label
+        Me.Button10 = New System.Windows.Forms.Button
+        Me.Button9 = New System.Windows.Forms.Button
+        Me.Button8 = New System.Windows.Forms.Button
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.usr_mail = New System.Windows.Forms.TextBox
+        Me.usr_ditta = New System.Windows.Forms.TextBox
+        Me.usr_cognome = New System.Windows.Forms.TextBox
+        Me.usr_nome = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.TabPage3 = New System.Windows.Forms.TabPage
+        Me.Label25 = New System.Windows.Forms.Label
+        Me.Label24 = New System.Windows.Forms.Label
+        Me.Label23 = New System.Windows.Forms.Label
+        Me.Label22 = New System.Windows.Forms.Label
+        Me.Label21 = New System.Windows.Forms.Label
+        Me.Label20 = New System.Windows.Forms.Label
+        Me.Button11 = New System.Windows.Forms.Button
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.Label18 = New System.Windows.Forms.Label
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.Label16 = New System.Windows.Forms.Label
+        Me.TabPage5 = New System.Windows.Forms.TabPage
+        Me.Label28 = New System.Windows.Forms.Label
+        Me.Label27 = New System.Windows.Forms.Label
+        Me.AxWebBrowser1 = New AxSHDocVw.AxWebBrowser
+        Me.AxWebBrowser2 = New AxSHDocVw.AxWebBrowser
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.TabPage5.SuspendLayout()
+        CType(Me.AxWebBrowser1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AxWebBrowser2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.AccessibleDescription = resources.GetString("StatusBar1.AccessibleDescription")
+        Me.StatusBar1.AccessibleName = resources.GetString("StatusBar1.AccessibleName")
+        Me.StatusBar1.Anchor = CType(resources.GetObject("StatusBar1.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.StatusBar1.BackgroundImage = CType(resources.GetObject("StatusBar1.BackgroundImage"), System.Drawing.Image)
+        Me.StatusBar1.Dock = CType(resources.GetObject("StatusBar1.Dock"), System.Windows.Forms.DockStyle)
+        Me.StatusBar1.Enabled = CBool(resources.GetObject("StatusBar1.Enabled"))
+        Me.StatusBar1.Font = CType(resources.GetObject("StatusBar1.Font"), System.Drawing.Font)
+        Me.StatusBar1.ImeMode = CType(resources.GetObject("StatusBar1.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.StatusBar1.Location = CType(resources.GetObject("StatusBar1.Location"), System.Drawing.Point)
+        Me.StatusBar1.Name = "StatusBar1"
+        Me.StatusBar1.RightToLeft = CType(resources.GetObject("StatusBar1.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.StatusBar1.Size = CType(resources.GetObject("StatusBar1.Size"), System.Drawing.Size)
+        Me.StatusBar1.TabIndex = CType(resources.GetObject("StatusBar1.TabIndex"), Integer)
+        Me.StatusBar1.Text = resources.GetString("StatusBar1.Text")
+        Me.StatusBar1.Visible = CBool(resources.GetObject("StatusBar1.Visible"))
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.AccessibleDescription = resources.GetString("GroupBox1.AccessibleDescription")
+        Me.GroupBox1.AccessibleName = resources.GetString("GroupBox1.AccessibleName")
+        Me.GroupBox1.Anchor = CType(resources.GetObject("GroupBox1.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.BackgroundImage = CType(resources.GetObject("GroupBox1.BackgroundImage"), System.Drawing.Image)
+        Me.GroupBox1.Controls.Add(Me.GroupBox3)
+        Me.GroupBox1.Controls.Add(Me.GroupBox2)
+        Me.GroupBox1.Dock = CType(resources.GetObject("GroupBox1.Dock"), System.Windows.Forms.DockStyle)
+        Me.GroupBox1.Enabled = CBool(resources.GetObject("GroupBox1.Enabled"))
+        Me.GroupBox1.Font = CType(resources.GetObject("GroupBox1.Font"), System.Drawing.Font)
+        Me.GroupBox1.ImeMode = CType(resources.GetObject("GroupBox1.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.GroupBox1.Location = CType(resources.GetObject("GroupBox1.Location"), System.Drawing.Point)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.RightToLeft = CType(resources.GetObject("GroupBox1.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.GroupBox1.Size = CType(resources.GetObject("GroupBox1.Size"), System.Drawing.Size)
+        Me.GroupBox1.TabIndex = CType(resources.GetObject("GroupBox1.TabIndex"), Integer)
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = resources.GetString("GroupBox1.Text")
+        Me.GroupBox1.Visible = CBool(resources.GetObject("GroupBox1.Visible"))
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.AccessibleDescription = resources.GetString("GroupBox3.AccessibleDescription")
+        Me.GroupBox3.AccessibleName = resources.GetString("GroupBox3.AccessibleName")
+        Me.GroupBox3.Anchor = CType(resources.GetObject("GroupBox3.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox3.BackgroundImage = CType(resources.GetObject("GroupBox3.BackgroundImage"), System.Drawing.Image)
+        Me.GroupBox3.Controls.Add(Me.ListaUtenti)
+        Me.GroupBox3.Dock = CType(resources.GetObject("GroupBox3.Dock"), System.Windows.Forms.DockStyle)
+        Me.GroupBox3.Enabled = CBool(resources.GetObject("GroupBox3.Enabled"))
+        Me.GroupBox3.Font = CType(resources.GetObject("GroupBox3.Font"), System.Drawing.Font)
+        Me.GroupBox3.ImeMode = CType(resources.GetObject("GroupBox3.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.GroupBox3.Location = CType(resources.GetObject("GroupBox3.Location"), System.Drawing.Point)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.RightToLeft = CType(resources.GetObject("GroupBox3.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.GroupBox3.Size = CType(resources.GetObject("GroupBox3.Size"), System.Drawing.Size)
+        Me.GroupBox3.TabIndex = CType(resources.GetObject("GroupBox3.TabIndex"), Integer)
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = resources.GetString("GroupBox3.Text")
+        Me.GroupBox3.Visible = CBool(resources.GetObject("GroupBox3.Visible"))
+        '
+        'ListaUtenti
+        '
+        Me.ListaUtenti.AccessibleDescription = resources.GetString("ListaUtenti.AccessibleDescription")
+        Me.ListaUtenti.AccessibleName = resources.GetString("ListaUtenti.AccessibleName")
+        Me.ListaUtenti.Anchor = CType(resources.GetObject("ListaUtenti.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.ListaUtenti.BackgroundImage = CType(resources.GetObject("ListaUtenti.BackgroundImage"), System.Drawing.Image)
+        Me.ListaUtenti.ColumnWidth = CType(resources.GetObject("ListaUtenti.ColumnWidth"), Integer)
+        Me.ListaUtenti.Dock = CType(resources.GetObject("ListaUtenti.Dock"), System.Windows.Forms.DockStyle)
+        Me.ListaUtenti.Enabled = CBool(resources.GetObject("ListaUtenti.Enabled"))
+        Me.ListaUtenti.Font = CType(resources.GetObject("ListaUtenti.Font"), System.Drawing.Font)
+        Me.ListaUtenti.HorizontalExtent = CType(resources.GetObject("ListaUtenti.HorizontalExtent"), Integer)
+        Me.ListaUtenti.HorizontalScrollbar = CBool(resources.GetObject("ListaUtenti.HorizontalScrollbar"))
+        Me.ListaUtenti.ImeMode = CType(resources.GetObject("ListaUtenti.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.ListaUtenti.IntegralHeight = CBool(resources.GetObject("ListaUtenti.IntegralHeight"))
+        Me.ListaUtenti.ItemHeight = CType(resources.GetObject("ListaUtenti.ItemHeight"), Integer)
+        Me.ListaUtenti.Location = CType(resources.GetObject("ListaUtenti.Location"), System.Drawing.Point)
+        Me.ListaUtenti.Name = "ListaUtenti"
+        Me.ListaUtenti.RightToLeft = CType(resources.GetObject("ListaUtenti.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.ListaUtenti.ScrollAlwaysVisible = CBool(resources.GetObject("ListaUtenti.ScrollAlwaysVisible"))
+        Me.ListaUtenti.Size = CType(resources.GetObject("ListaUtenti.Size"), System.Drawing.Size)
+        Me.ListaUtenti.TabIndex = CType(resources.GetObject("ListaUtenti.TabIndex"), Integer)
+        Me.ListaUtenti.Visible = CBool(resources.GetObject("ListaUtenti.Visible"))
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.AccessibleDescription = resources.GetString("GroupBox2.AccessibleDescription")
+        Me.GroupBox2.AccessibleName = resources.GetString("GroupBox2.AccessibleName")
+        Me.GroupBox2.Anchor = CType(resources.GetObject("GroupBox2.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox2.BackgroundImage = CType(resources.GetObject("GroupBox2.BackgroundImage"), System.Drawing.Image)
+        Me.GroupBox2.Controls.Add(Me.ListaNewsletter)
+        Me.GroupBox2.Dock = CType(resources.GetObject("GroupBox2.Dock"), System.Windows.Forms.DockStyle)
+        Me.GroupBox2.Enabled = CBool(resources.GetObject("GroupBox2.Enabled"))
+        Me.GroupBox2.Font = CType(resources.GetObject("GroupBox2.Font"), System.Drawing.Font)
+        Me.GroupBox2.ImeMode = CType(resources.GetObject("GroupBox2.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.GroupBox2.Location = CType(resources.GetObject("GroupBox2.Location"), System.Drawing.Point)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.RightToLeft = CType(resources.GetObject("GroupBox2.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.GroupBox2.Size = CType(resources.GetObject("GroupBox2.Size"), System.Drawing.Size)
+        Me.GroupBox2.TabIndex = CType(resources.GetObject("GroupBox2.TabIndex"), Integer)
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = resources.GetString("GroupBox2.Text")
+        Me.GroupBox2.Visible = CBool(resources.GetObject("GroupBox2.Visible"))
+        '
+        'ListaNewsletter
+        '
+        Me.ListaNewsletter.AccessibleDescription = resources.GetString("ListaNewsletter.AccessibleDescription")
+        Me.ListaNewsletter.AccessibleName = resources.GetString("ListaNewsletter.AccessibleName")
+        Me.ListaNewsletter.Anchor = CType(resources.GetObject("ListaNewsletter.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.ListaNewsletter.BackgroundImage = CType(resources.GetObject("ListaNewsletter.BackgroundImage"), System.Drawing.Image)
+        Me.ListaNewsletter.ColumnWidth = CType(resources.GetObject("ListaNewsletter.ColumnWidth"), Integer)
+        Me.ListaNewsletter.Dock = CType(resources.GetObject("ListaNewsletter.Dock"), System.Windows.Forms.DockStyle)
+        Me.ListaNewsletter.Enabled = CBool(resources.GetObject("ListaNewsletter.Enabled"))
+        Me.ListaNewsletter.Font = CType(resources.GetObject("ListaNewsletter.Font"), System.Drawing.Font)
+        Me.ListaNewsletter.HorizontalExtent = CType(resources.GetObject("ListaNewsletter.HorizontalExtent"), Integer)
+        Me.ListaNewsletter.HorizontalScrollbar = CBool(resources.GetObject("ListaNewsletter.HorizontalScrollbar"))
+        Me.ListaNewsletter.ImeMode = CType(resources.GetObject("ListaNewsletter.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.ListaNewsletter.IntegralHeight = CBool(resources.GetObject("ListaNewsletter.IntegralHeight"))
+        Me.ListaNewsletter.ItemHeight = CType(resources.GetObject("ListaNewsletter.ItemHeight"), Integer)
+        Me.ListaNewsletter.Location = CType(resources.GetObject("ListaNewsletter.Location"), System.Drawing.Point)
+        Me.ListaNewsletter.Name = "ListaNewsletter"
+        Me.ListaNewsletter.RightToLeft = CType(resources.GetObject("ListaNewsletter.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.ListaNewsletter.ScrollAlwaysVisible = CBool(resources.GetObject("ListaNewsletter.ScrollAlwaysVisible"))
+        Me.ListaNewsletter.Size = CType(resources.GetObject("ListaNewsletter.Size"), System.Drawing.Size)
+        Me.ListaNewsletter.TabIndex = CType(resources.GetObject("ListaNewsletter.TabIndex"), Integer)
+        Me.ListaNewsletter.Visible = CBool(resources.GetObject("ListaNewsletter.Visible"))
+        '
+        'MainMenu1
+        '
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem2, Me.MenuItem7})
+        Me.MainMenu1.RightToLeft = CType(resources.GetObject("MainMenu1.RightToLeft"), System.Windows.Forms.RightToLeft)
+        '
+        'MenuItem1
+        '
+        Me.MenuItem1.Enabled = CBool(resources.GetObject("MenuItem1.Enabled"))
+        Me.MenuItem1.Index = 0
+        Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem5, Me.MenuItem6})
+        Me.MenuItem1.Shortcut = CType(resources.GetObject("MenuItem1.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem1.ShowShortcut = CBool(resources.GetObject("MenuItem1.ShowShortcut"))
+        Me.MenuItem1.Text = resources.GetString("MenuItem1.Text")
+        Me.MenuItem1.Visible = CBool(resources.GetObject("MenuItem1.Visible"))
+        '
+        'MenuItem5
+        '
+        Me.MenuItem5.Enabled = CBool(resources.GetObject("MenuItem5.Enabled"))
+        Me.MenuItem5.Index = 0
+        Me.MenuItem5.Shortcut = CType(resources.GetObject("MenuItem5.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem5.ShowShortcut = CBool(resources.GetObject("MenuItem5.ShowShortcut"))
+        Me.MenuItem5.Text = resources.GetString("MenuItem5.Text")
+        Me.MenuItem5.Visible = CBool(resources.GetObject("MenuItem5.Visible"))
+        '
+        'MenuItem6
+        '
+        Me.MenuItem6.Enabled = CBool(resources.GetObject("MenuItem6.Enabled"))
+        Me.MenuItem6.Index = 1
+        Me.MenuItem6.Shortcut = CType(resources.GetObject("MenuItem6.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem6.ShowShortcut = CBool(resources.GetObject("MenuItem6.ShowShortcut"))
+        Me.MenuItem6.Text = resources.GetString("MenuItem6.Text")
+        Me.MenuItem6.Visible = CBool(resources.GetObject("MenuItem6.Visible"))
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Enabled = CBool(resources.GetObject("MenuItem2.Enabled"))
+        Me.MenuItem2.Index = 1
+        Me.MenuItem2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem3, Me.MenuItem4})
+        Me.MenuItem2.Shortcut = CType(resources.GetObject("MenuItem2.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem2.ShowShortcut = CBool(resources.GetObject("MenuItem2.ShowShortcut"))
+        Me.MenuItem2.Text = resources.GetString("MenuItem2.Text")
+        Me.MenuItem2.Visible = CBool(resources.GetObject("MenuItem2.Visible"))
+        '
+        'MenuItem3
+        '
+        Me.MenuItem3.Checked = True
+        Me.MenuItem3.Enabled = CBool(resources.GetObject("MenuItem3.Enabled"))
+        Me.MenuItem3.Index = 0
+        Me.MenuItem3.Shortcut = CType(resources.GetObject("MenuItem3.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem3.ShowShortcut = CBool(resources.GetObject("MenuItem3.ShowShortcut"))
+        Me.MenuItem3.Text = resources.GetString("MenuItem3.Text")
+        Me.MenuItem3.Visible = CBool(resources.GetObject("MenuItem3.Visible"))
+        '
+        'MenuItem4
+        '
+        Me.MenuItem4.Enabled = CBool(resources.GetObject("MenuItem4.Enabled"))
+        Me.MenuItem4.Index = 1
+        Me.MenuItem4.Shortcut = CType(resources.GetObject("MenuItem4.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem4.ShowShortcut = CBool(resources.GetObject("MenuItem4.ShowShortcut"))
+        Me.MenuItem4.Text = resources.GetString("MenuItem4.Text")
+        Me.MenuItem4.Visible = CBool(resources.GetObject("MenuItem4.Visible"))
+        '
+        'MenuItem7
+        '
+        Me.MenuItem7.Enabled = CBool(resources.GetObject("MenuItem7.Enabled"))
+        Me.MenuItem7.Index = 2
+        Me.MenuItem7.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem9, Me.MenuItem10})
+        Me.MenuItem7.Shortcut = CType(resources.GetObject("MenuItem7.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem7.ShowShortcut = CBool(resources.GetObject("MenuItem7.ShowShortcut"))
+        Me.MenuItem7.Text = resources.GetString("MenuItem7.Text")
+        Me.MenuItem7.Visible = CBool(resources.GetObject("MenuItem7.Visible"))
+        '
+        'MenuItem9
+        '
+        Me.MenuItem9.Enabled = CBool(resources.GetObject("MenuItem9.Enabled"))
+        Me.MenuItem9.Index = 0
+        Me.MenuItem9.Shortcut = CType(resources.GetObject("MenuItem9.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem9.ShowShortcut = CBool(resources.GetObject("MenuItem9.ShowShortcut"))
+        Me.MenuItem9.Text = resources.GetString("MenuItem9.Text")
+        Me.MenuItem9.Visible = CBool(resources.GetObject("MenuItem9.Visible"))
+        '
+        'MenuItem10
+        '
+        Me.MenuItem10.Enabled = CBool(resources.GetObject("MenuItem10.Enabled"))
+        Me.MenuItem10.Index = 1
+        Me.MenuItem10.Shortcut = CType(resources.GetObject("MenuItem10.Shortcut"), System.Windows.Forms.Shortcut)
+        Me.MenuItem10.ShowShortcut = CBool(resources.GetObject("MenuItem10.ShowShortcut"))
+        Me.MenuItem10.Text = resources.GetString("MenuItem10.Text")
+        Me.MenuItem10.Visible = CBool(resources.GetObject("MenuItem10.Visible"))
+        '
+        'TabControl1
+        '
+        Me.TabControl1.AccessibleDescription = resources.GetString("TabControl1.AccessibleDescription")
+        Me.TabControl1.AccessibleName = resources.GetString("TabControl1.AccessibleName")
+        Me.TabControl1.Alignment = CType(resources.GetObject("TabControl1.Alignment"), System.Windows.Forms.TabAlignment)
+        Me.TabControl1.Anchor = CType(resources.GetObject("TabControl1.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Appearance = CType(resources.GetObject("TabControl1.Appearance"), System.Windows.Forms.TabAppearance)
+        Me.TabControl1.BackgroundImage = CType(resources.GetObject("TabControl1.BackgroundImage"), System.Drawing.Image)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage5)
+        Me.TabControl1.Dock = CType(resources.GetObject("TabControl1.Dock"), System.Windows.Forms.DockStyle)
+        Me.TabControl1.Enabled = CBool(resources.GetObject("TabControl1.Enabled"))
+        Me.TabControl1.Font = CType(resources.GetObject("TabControl1.Font"), System.Drawing.Font)
+        Me.TabControl1.ImeMode = CType(resources.GetObject("TabControl1.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.TabControl1.ItemSize = CType(resources.GetObject("TabControl1.ItemSize"), System.Drawing.Size)
+        Me.TabControl1.Location = CType(resources.GetObject("TabControl1.Location"), System.Drawing.Point)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Padding = CType(resources.GetObject("TabControl1.Padding"), System.Drawing.Point)
+        Me.TabControl1.RightToLeft = CType(resources.GetObject("TabControl1.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.ShowToolTips = CBool(resources.GetObject("TabControl1.ShowToolTips"))
+        Me.TabControl1.Size = CType(resources.GetObject("TabControl1.Size"), System.Drawing.Size)
+        Me.TabControl1.TabIndex = CType(resources.GetObject("TabControl1.TabIndex"), Integer)
+        Me.TabControl1.Text = resources.GetString("TabControl1.Text")
+        Me.TabControl1.Visible = CBool(resources.GetObject("TabControl1.Visible"))
+        '
+        'TabPage2
+        '
+        Me.TabPage2.AccessibleDescription = resources.GetString("TabPage2.AccessibleDescription")
+        Me.TabPage2.AccessibleName = resources.GetString("TabPage2.AccessibleName")
+        Me.TabPage2.Anchor = CType(resources.GetObject("TabPage2.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.TabPage2.AutoScroll = CBool(resources.GetObject("TabPage2.AutoScroll"))
+        Me.TabPage2.AutoScrollMargin = CType(resources.GetObject("TabPage2.AutoScrollMargin"), System.Drawing.Size)
+        Me.TabPage2.AutoScrollMinSize = CType(resources.GetObject("TabPage2.AutoScrollMinSize"), System.Drawing.Size)
+        Me.TabPage2.BackgroundImage = CType(resources.GetObject("TabPage2.BackgroundImage"), System.Drawing.Image)
+        Me.TabPage2.Controls.Add(Me.nws_messaggio)
+        Me.TabPage2.Controls.Add(Me.Button7)
+        Me.TabPage2.Controls.Add(Me.Label11)
+        Me.TabPage2.Controls.Add(Me.Button6)
+        Me.TabPage2.Controls.Add(Me.nws_id)
+        Me.TabPage2.Controls.Add(Me.Button5)
+        Me.TabPage2.Controls.Add(Me.Button2)
+        Me.TabPage2.Controls.Add(Me.Button4)
+        Me.TabPage2.Controls.Add(Me.nws_oggetto)
+        Me.TabPage2.Controls.Add(Me.nws_titolo)
+        Me.TabPage2.Controls.Add(Me.nws_html)
+        Me.TabPage2.Controls.Add(Me.nws_testo)
+        Me.TabPage2.Controls.Add(Me.Label12)
+        Me.TabPage2.Controls.Add(Me.Label10)
+        Me.TabPage2.Controls.Add(Me.Label9)
+        Me.TabPage2.Dock = CType(resources.GetObject("TabPage2.Dock"), System.Windows.Forms.DockStyle)
+        Me.TabPage2.Enabled = CBool(resources.GetObject("TabPage2.Enabled"))
+        Me.TabPage2.Font = CType(resources.GetObject("TabPage2.Font"), System.Drawing.Font)
+        Me.TabPage2.ImageIndex = CType(resources.GetObject("TabPage2.ImageIndex"), Integer)
+        Me.TabPage2.ImeMode = CType(resources.GetObject("TabPage2.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.TabPage2.Location = CType(resources.GetObject("TabPage2.Location"), System.Drawing.Point)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.RightToLeft = CType(resources.GetObject("TabPage2.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.TabPage2.Size = CType(resources.GetObject("TabPage2.Size"), System.Drawing.Size)
+        Me.TabPage2.TabIndex = CType(resources.GetObject("TabPage2.TabIndex"), Integer)
+        Me.TabPage2.Text = resources.GetString("TabPage2.Text")
+        Me.TabPage2.ToolTipText = resources.GetString("TabPage2.ToolTipText")
+        Me.TabPage2.Visible = CBool(resources.GetObject("TabPage2.Visible"))
+        '
+        'nws_messaggio
+        '
+        Me.nws_messaggio.AccessibleDescription = resources.GetString("nws_messaggio.AccessibleDescription")
+        Me.nws_messaggio.AccessibleName = resources.GetString("nws_messaggio.AccessibleName")
+        Me.nws_messaggio.Anchor = CType(resources.GetObject("nws_messaggio.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.nws_messaggio.AutoSize = CBool(resources.GetObject("nws_messaggio.AutoSize"))
+        Me.nws_messaggio.BackgroundImage = CType(resources.GetObject("nws_messaggio.BackgroundImage"), System.Drawing.Image)
+        Me.nws_messaggio.BulletIndent = CType(resources.GetObject("nws_messaggio.BulletIndent"), Integer)
+        Me.nws_messaggio.Dock = CType(resources.GetObject("nws_messaggio.Dock"), System.Windows.Forms.DockStyle)
+        Me.nws_messaggio.Enabled = CBool(resources.GetObject("nws_messaggio.Enabled"))
+        Me.nws_messaggio.Font = CType(resources.GetObject("nws_messaggio.Font"), System.Drawing.Font)
+        Me.nws_messaggio.ImeMode = CType(resources.GetObject("nws_messaggio.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.nws_messaggio.Location = CType(resources.GetObject("nws_messaggio.Location"), System.Drawing.Point)
+        Me.nws_messaggio.MaxLength = CType(resources.GetObject("nws_messaggio.MaxLength"), Integer)
+        Me.nws_messaggio.Multiline = CBool(resources.GetObject("nws_messaggio.Multiline"))
+        Me.nws_messaggio.Name = "nws_messaggio"
+        Me.nws_messaggio.RightMargin = CType(resources.GetObject("nws_messaggio.RightMargin"), Integer)
+        Me.nws_messaggio.RightToLeft = CType(resources.GetObject("nws_messaggio.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.nws_messaggio.ScrollBars = CType(resources.GetObject("nws_messaggio.ScrollBars"), System.Windows.Forms.RichTextBoxScrollBars)
+        Me.nws_messaggio.Size = CType(resources.GetObject("nws_messaggio.Size"), System.Drawing.Size)
+        Me.nws_messaggio.TabIndex = CType(resources.GetObject("nws_messaggio.TabIndex"), Integer)
+        Me.nws_messaggio.Text = resources.GetString("nws_messaggio.Text")
+        Me.nws_messaggio.Visible = CBool(resources.GetObject("nws_messaggio.Visible"))
+        Me.nws_messaggio.WordWrap = CBool(resources.GetObject("nws_messaggio.WordWrap"))
+        Me.nws_messaggio.ZoomFactor = CType(resources.GetObject("nws_messaggio.ZoomFactor"), Single)
+        '
+        'Button7
+        '
+        Me.Button7.AccessibleDescription = resources.GetString("Button7.AccessibleDescription")
+        Me.Button7.AccessibleName = resources.GetString("Button7.AccessibleName")
+        Me.Button7.Anchor = CType(resources.GetObject("Button7.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.Button7.BackgroundImage = CType(resources.GetObject("Button7.BackgroundImage"), System.Drawing.Image)
+        Me.Button7.Dock = CType(resources.GetObject("Button7.Dock"), System.Windows.Forms.DockStyle)
+        Me.Button7.Enabled = CBool(resources.GetObject("Button7.Enabled"))
+        Me.Button7.FlatStyle = CType(resources.GetObject("Button7.FlatStyle"), System.Windows.Forms.FlatStyle)
+        Me.Button7.Font = CType(resources.GetObject("Button7.Font"), System.Drawing.Font)
+        Me.Button7.Image = CType(resources.GetObject("Button7.Image"), System.Drawing.Image)
+        Me.Button7.ImageAlign = CType(resources.GetObject("Button7.ImageAlign"), System.Drawing.ContentAlignment)
+        Me.Button7.ImageIndex = CType(resources.GetObject("Button7.ImageIndex"), Integer)
+        Me.Button7.ImeMode = CType(resources.GetObject("Button7.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.Button7.Location = CType(resources.GetObject("Button7.Location"), System.Drawing.Point)
+        Me.Button7.Name = "Button7"
+        Me.Button7.RightToLeft = CType(resources.GetObject("Button7.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.Button7.Size = CType(resources.GetObject("Button7.Size"), System.Drawing.Size)
+        Me.Button7.TabIndex = CType(resources.GetObject("Button7.TabIndex"), Integer)
+        Me.Button7.Text = resources.GetString("Button7.Text")
+        Me.Button7.TextAlign = CType(resources.GetObject("Button7.TextAlign"), System.Drawing.ContentAlignment)
+        Me.Button7.Visible = CBool(resources.GetObject("Button7.Visible"))
+        '
+        'Label11
+        '
+        Me.Label11.AccessibleDescription = resources.GetString("Label11.AccessibleDescription")
+        Me.Label11.AccessibleName = resources.GetString("Label11.AccessibleName")
+        Me.Label11.Anchor = CType(resources.GetObject("Label11.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.Label11.AutoSize = CBool(resources.GetObject("Label11.AutoSize"))
+        Me.Label11.Dock = CType(resources.GetObject("Label11.Dock"), System.Windows.Forms.DockStyle)
+        Me.Label11.Enabled = CBool(resources.GetObject("Label11.Enabled"))
+        Me.Label11.Font = CType(resources.GetObject("Label11.Font"), System.Drawing.Font)
+        Me.Label11.Image = CType(resources.GetObject("Label11.Image"), System.Drawing.Image)
+        Me.Label11.ImageAlign = CType(resources.GetObject("Label11.ImageAlign"), System.Drawing.ContentAlignment)
+        Me.Label11.ImageIndex = CType(resources.GetObject("Label11.ImageIndex"), Integer)
+        Me.Label11.ImeMode = CType(resources.GetObject("Label11.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.Label11.Location = CType(resources.GetObject("Label11.Location"), System.Drawing.Point)
+        Me.Label11.Name = "Label11"
+        Me.Label11.RightToLeft = CType(resources.GetObject("Label11.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.Label11.Size = CType(resources.GetObject("Label11.Size"), System.Drawing.Size)
+        Me.Label11.TabIndex = CType(resources.GetObject("Label11.TabIndex"), Integer)
+        Me.Label11.Text = resources.GetString("Label11.Text")
+        Me.Label11.TextAlign = CType(resources.GetObject("Label11.TextAlign"), System.Drawing.ContentAlignment)
+        Me.Label11.Visible = CBool(resources.GetObject("Label11.Visible"))
+        '
+        'Button6
+        '
+        Me.Button6.AccessibleDescription = resources.GetString("Button6.AccessibleDescription")
+        Me.Button6.AccessibleName = resources.GetString("Button6.AccessibleName")
+        Me.Button6.Anchor = CType(resources.GetObject("Button6.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.Button6.BackgroundImage = CType(resources.GetObject("Button6.BackgroundImage"), System.Drawing.Image)
+        Me.Button6.Dock = CType(resources.GetObject("Button6.Dock"), System.Windows.Forms.DockStyle)
+        Me.Button6.Enabled = CBool(resources.GetObject("Button6.Enabled"))
+        Me.Button6.FlatStyle = CType(resources.GetObject("Button6.FlatStyle"), System.Windows.Forms.FlatStyle)
+        Me.Button6.Font = CType(resources.GetObject("Button6.Font"), System.Drawing.Font)
+        Me.Button6.Image = CType(resources.GetObject("Button6.Image"), System.Drawing.Image)
+        Me.Button6.ImageAlign = CType(resources.GetObject("Button6.ImageAlign"), System.Drawing.ContentAlignment)
+        Me.Button6.ImageIndex = CType(resources.GetObject("Button6.ImageIndex"), Integer)
+        Me.Button6.ImeMode = CType(resources.GetObject("Button6.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.Button6.Location = CType(resources.GetObject("Button6.Location"), System.Drawing.Point)
+        Me.Button6.Name = "Button6"
+        Me.Button6.RightToLeft = CType(resources.GetObject("Button6.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.Button6.Size = CType(resources.GetObject("Button6.Size"), System.Drawing.Size)
+        Me.Button6.TabIndex = CType(resources.GetObject("Button6.TabIndex"), Integer)
+        Me.Button6.Text = resources.GetString("Button6.Text")
+        Me.Button6.TextAlign = CType(resources.GetObject("Button6.TextAlign"), System.Drawing.ContentAlignment)
+        Me.Button6.Visible = CBool(resources.GetObject("Button6.Visible"))
+        '
+        'nws_id
+        '
+        Me.nws_id.AccessibleDescription = resources.GetString("nws_id.AccessibleDescription")
+        Me.nws_id.AccessibleName = resources.GetString("nws_id.AccessibleName")
+        Me.nws_id.Anchor = CType(resources.GetObject("nws_id.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.nws_id.AutoSize = CBool(resources.GetObject("nws_id.AutoSize"))
+        Me.nws_id.BackgroundImage = CType(resources.GetObject("nws_id.BackgroundImage"), System.Drawing.Image)
+        Me.nws_id.Dock = CType(resources.GetObject("nws_id.Dock"), System.Windows.Forms.DockStyle)
+        Me.nws_id.Enabled = CBool(resources.GetObject("nws_id.Enabled"))
+        Me.nws_id.Font = CType(resources.GetObject("nws_id.Font"), System.Drawing.Font)
+        Me.nws_id.ImeMode = CType(resources.GetObject("nws_id.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.nws_id.Location = CType(resources.GetObject("nws_id.Location"), System.Drawing.Point)
+        Me.nws_id.MaxLength = CType(resources.GetObject("nws_id.MaxLength"), Integer)
+        Me.nws_id.Multiline = CBool(resources.GetObject("nws_id.Multiline"))
+        Me.nws_id.Name = "nws_id"
+        Me.nws_id.PasswordChar = CType(resources.GetObject("nws_id.PasswordChar"), Char)
+        Me.nws_id.RightToLeft = CType(resources.GetObject("nws_id.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.nws_id.ScrollBars = CType(resources.GetObject("nws_id.ScrollBars"), System.Windows.Forms.ScrollBars)
+        Me.nws_id.Size = CType(resources.GetObject("nws_id.Size"), System.Drawing.Size)
+        Me.nws_id.TabIndex = CType(resources.GetObject("nws_id.TabIndex"), Integer)
+        Me.nws_id.Text = resources.GetString("nws_id.Text")
+        Me.nws_id.TextAlign = CType(resources.GetObject("nws_id.TextAlign"), System.Windows.Forms.HorizontalAlignment)
+        Me.nws_id.Visible = CBool(resources.GetObject("nws_id.Visible"))
+        Me.nws_id.WordWrap = CBool(resources.GetObject("nws_id.WordWrap"))
+        '
+        'Button5
+        '
+        Me.Button5.AccessibleDescription = resources.GetString("Button5.AccessibleDescription")
+        Me.Button5.AccessibleName = resources.GetString("Button5.AccessibleName")
+        Me.Button5.Anchor = CType(resources.GetObject("Button5.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.Button5.BackgroundImage = CType(resources.GetObject("Button5.BackgroundImage"), System.Drawing.Image)
+        Me.Button5.Dock = CType(resources.GetObject("Button5.Dock"), System.Windows.Forms.DockStyle)
+        Me.Button5.Enabled = CBool(resources.GetObject("Button5.Enabled"))
+        Me.Button5.FlatStyle = CType(resources.GetObject("Button5.FlatStyle"), System.Windows.Forms.FlatStyle)
+        Me.Button5.Font = CType(resources.GetObject("Button5.Font"), System.Drawing.Font)
+        Me.Button5.Image = CType(resources.GetObject("Button5.Image"), System.Drawing.Image)
+        Me.Button5.ImageAlign = CType(resources.GetObject("Button5.ImageAlign"), System.Drawing.ContentAlignment)
+        Me.Button5.ImageIndex = CType(resources.GetObject("Button5.ImageIndex"), Integer)
+        Me.Button5.ImeMode = CType(resources.GetObject("Button5.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.Button5.Location = CType(resources.GetObject("Button5.Location"), System.Drawing.Point)
+        Me.Button5.Name = "Button5"
+        Me.Button5.RightToLeft = CType(resources.GetObject("Button5.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.Button5.Size = CType(resources.GetObject("Button5.Size"), System.Drawing.Size)
+        Me.Button5.TabIndex = CType(resources.GetObject("Button5.TabIndex"), Integer)
+        Me.Button5.Text = resources.GetString("Button5.Text")
+        Me.Button5.TextAlign = CType(resources.GetObject("Button5.TextAlign"), System.Drawing.ContentAlignment)
+        Me.Button5.Visible = CBool(resources.GetObject("Button5.Visible"))
+        '
+        'Button2
+        '
+        Me.Button2.AccessibleDescription = resources.GetString("Button2.AccessibleDescription")
+        Me.Button2.AccessibleName = resources.GetString("Button2.AccessibleName")
+        Me.Button2.Anchor = CType(resources.GetObject("Button2.Anchor"), System.Windows.Forms.AnchorStyles)
+        Me.Button2.BackgroundImage = CType(resources.GetObject("Button2.BackgroundImage"), System.Drawing.Image)
+        Me.Button2.Dock = CType(resources.GetObject("Button2.Dock"), System.Windows.Forms.DockStyle)
+        Me.Button2.Enabled = CBool(resources.GetObject("Button2.Enabled"))
+        Me.Button2.FlatStyle = CType(resources.GetObject("Button2.FlatStyle"), System.Windows.Forms.FlatStyle)
+        Me.Button2.Font = CType(resources.GetObject("Button2.Font"), System.Drawing.Font)
+        Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
+        Me.Button2.ImageAlign = CType(resources.GetObject("Button2.ImageAlign"), System.Drawing.ContentAlignment)
+        Me.Button2.ImageIndex = CType(resources.GetObject("Button2.ImageIndex"), Integer)
+        Me.Button2.ImeMode = CType(resources.GetObject("Button2.ImeMode"), System.Windows.Forms.ImeMode)
+        Me.Button2.Location = CType(resources.GetObject("Button2.Location"), System.Drawing.Point)
+        Me.Button2.Name = "Button2"
+        Me.Button2.RightToLeft = CType(resources.GetObject("Button2.RightToLeft"), System.Windows.Forms.RightToLeft)
+        Me.Button2.Size = CType(resources.GetObject("Button2.Size"), System.Drawing.Size)
+        Me.Button2.TabIndex = CType(resources.GetObject("Button2.TabIndex"), Integer)
+        Me.Button2.Text = resources.GetString("Button2.Text")
+        Me.Button2.TextAlign = CType(resources.GetObject("Button2.TextAlign"), System.Drawing.ContentAlignment)
+        Me.Button2.Visible = CBool(resources.GetObject("Button2.Visible"))
+        '
+        'Button4
+        '
+        Me.Button4.AccessibleDescription = resources.GetString("Button4.AccessibleDescription")
+        Me.Button4.AccessibleName = resources.GetString("Button4.AccessibleName")
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
+
+#End Region
+End Class
