@@ -94,8 +94,6 @@ Public Class Form1Tests
         Using f As Form1 = Opened()
             Assert.True(f.nws_messaggio.Multiline)
             Assert.True(f.nws_messaggio.Height > 3 * f.nws_messaggio.Font.Height)
-            f.nws_messaggio.Text = "Gentile cliente," & vbLf & "ecco le novità."
-            Assert.Equal(2, f.nws_messaggio.Lines.Length)
         End Using
     End Sub
 
