@@ -34,8 +34,8 @@ Public Class Form1Tests
             For Each page As TabPage In f.TabControl1.TabPages
                 titles.Add(page.Text)
                 Dim title As Size = TextRenderer.MeasureText(page.Text, f.TabControl1.Font)
-                Assert.True(f.TabControl1.GetTabRect(titles.Count - 1).Width > title.Width, page.Text & " is cut off")
-                Assert.True(f.TabControl1.GetTabRect(titles.Count - 1).Height > title.Height, page.Text & " is cut off")
+                Dim tab As Rectangle = f.TabControl1.GetTabRect(titles.Count - 1)
+                Assert.True(tab.Width > title.Width And tab.Height > title.Height, page.Text & " is cut off")
             Next
             Assert.Equal({"Newsletter", "Opzioni", "Utenti", "TabPage3", "TabPage5"}, titles)
         End Using
