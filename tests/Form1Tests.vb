@@ -94,6 +94,12 @@ Public Class Form1Tests
         Using f As Form1 = Opened()
             Assert.True(f.nws_messaggio.Multiline)
             Assert.True(f.nws_messaggio.Height > 3 * f.nws_messaggio.Font.Height)
+            For Each box As RichTextBox In {f.nws_messaggio, f.opt_firma}
+                f.TabControl1.SelectedTab = CType(box.Parent, TabPage)
+                box.Text = String.Join(" ", Enumerable.Repeat("parola", 100))
+                Application.DoEvents()
+                Assert.True(box.GetPositionFromCharIndex(box.TextLength - 1).X < box.ClientSize.Width, box.Name & " cuts off a long line")
+            Next
         End Using
     End Sub
 
