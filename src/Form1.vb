@@ -198,7 +198,7 @@ Partial Public Class Form1
         Me.StatusBar1.Anchor = CType(resources.GetObject("StatusBar1.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.StatusBar1.BackgroundImage = CType(resources.GetObject("StatusBar1.BackgroundImage"), System.Drawing.Image)
         Me.StatusBar1.Dock = CType(resources.GetObject("StatusBar1.Dock"), System.Windows.Forms.DockStyle)
-        Me.StatusBar1.Enabled = CBool(resources.GetObject("StatusBar1.Enabled"))
+        Me.StatusBar1.Enabled = CType(resources.GetObject("StatusBar1.Enabled"), Boolean)
         Me.StatusBar1.Font = CType(resources.GetObject("StatusBar1.Font"), System.Drawing.Font)
         Me.StatusBar1.ImeMode = CType(resources.GetObject("StatusBar1.ImeMode"), System.Windows.Forms.ImeMode)
         Me.StatusBar1.Location = CType(resources.GetObject("StatusBar1.Location"), System.Drawing.Point)
@@ -207,7 +207,7 @@ Partial Public Class Form1
         Me.StatusBar1.Size = CType(resources.GetObject("StatusBar1.Size"), System.Drawing.Size)
         Me.StatusBar1.TabIndex = CType(resources.GetObject("StatusBar1.TabIndex"), Integer)
         Me.StatusBar1.Text = resources.GetString("StatusBar1.Text")
-        Me.StatusBar1.Visible = CBool(resources.GetObject("StatusBar1.Visible"))
+        Me.StatusBar1.Visible = CType(resources.GetObject("StatusBar1.Visible"), Boolean)
         '
         'GroupBox1
         '
@@ -218,7 +218,7 @@ Partial Public Class Form1
         Me.GroupBox1.Controls.Add(Me.GroupBox3)
         Me.GroupBox1.Controls.Add(Me.GroupBox2)
         Me.GroupBox1.Dock = CType(resources.GetObject("GroupBox1.Dock"), System.Windows.Forms.DockStyle)
-        Me.GroupBox1.Enabled = CBool(resources.GetObject("GroupBox1.Enabled"))
+        Me.GroupBox1.Enabled = CType(resources.GetObject("GroupBox1.Enabled"), Boolean)
         Me.GroupBox1.Font = CType(resources.GetObject("GroupBox1.Font"), System.Drawing.Font)
         Me.GroupBox1.ImeMode = CType(resources.GetObject("GroupBox1.ImeMode"), System.Windows.Forms.ImeMode)
         Me.GroupBox1.Location = CType(resources.GetObject("GroupBox1.Location"), System.Drawing.Point)
@@ -228,7 +228,7 @@ Partial Public Class Form1
         Me.GroupBox1.TabIndex = CType(resources.GetObject("GroupBox1.TabIndex"), Integer)
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = resources.GetString("GroupBox1.Text")
-        Me.GroupBox1.Visible = CBool(resources.GetObject("GroupBox1.Visible"))
+        Me.GroupBox1.Visible = CType(resources.GetObject("GroupBox1.Visible"), Boolean)
         '
         'GroupBox3
         '
@@ -238,7 +238,7 @@ Partial Public Class Form1
         Me.GroupBox3.BackgroundImage = CType(resources.GetObject("GroupBox3.BackgroundImage"), System.Drawing.Image)
         Me.GroupBox3.Controls.Add(Me.ListaUtenti)
         Me.GroupBox3.Dock = CType(resources.GetObject("GroupBox3.Dock"), System.Windows.Forms.DockStyle)
-        Me.GroupBox3.Enabled = CBool(resources.GetObject("GroupBox3.Enabled"))
+        Me.GroupBox3.Enabled = CType(resources.GetObject("GroupBox3.Enabled"), Boolean)
         Me.GroupBox3.Font = CType(resources.GetObject("GroupBox3.Font"), System.Drawing.Font)
         Me.GroupBox3.ImeMode = CType(resources.GetObject("GroupBox3.ImeMode"), System.Windows.Forms.ImeMode)
         Me.GroupBox3.Location = CType(resources.GetObject("GroupBox3.Location"), System.Drawing.Point)
@@ -248,7 +248,7 @@ Partial Public Class Form1
         Me.GroupBox3.TabIndex = CType(resources.GetObject("GroupBox3.TabIndex"), Integer)
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = resources.GetString("GroupBox3.Text")
-        Me.GroupBox3.Visible = CBool(resources.GetObject("GroupBox3.Visible"))
+        Me.GroupBox3.Visible = CType(resources.GetObject("GroupBox3.Visible"), Boolean)
         '
         'ListaUtenti
         '
@@ -258,20 +258,20 @@ Partial Public Class Form1
         Me.ListaUtenti.BackgroundImage = CType(resources.GetObject("ListaUtenti.BackgroundImage"), System.Drawing.Image)
         Me.ListaUtenti.ColumnWidth = CType(resources.GetObject("ListaUtenti.ColumnWidth"), Integer)
         Me.ListaUtenti.Dock = CType(resources.GetObject("ListaUtenti.Dock"), System.Windows.Forms.DockStyle)
-        Me.ListaUtenti.Enabled = CBool(resources.GetObject("ListaUtenti.Enabled"))
+        Me.ListaUtenti.Enabled = CType(resources.GetObject("ListaUtenti.Enabled"), Boolean)
         Me.ListaUtenti.Font = CType(resources.GetObject("ListaUtenti.Font"), System.Drawing.Font)
         Me.ListaUtenti.HorizontalExtent = CType(resources.GetObject("ListaUtenti.HorizontalExtent"), Integer)
-        Me.ListaUtenti.HorizontalScrollbar = CBool(resources.GetObject("ListaUtenti.HorizontalScrollbar"))
+        Me.ListaUtenti.HorizontalScrollbar = CType(resources.GetObject("ListaUtenti.HorizontalScrollbar"), Boolean)
         Me.ListaUtenti.ImeMode = CType(resources.GetObject("ListaUtenti.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.ListaUtenti.IntegralHeight = CBool(resources.GetObject("ListaUtenti.IntegralHeight"))
+        Me.ListaUtenti.IntegralHeight = CType(resources.GetObject("ListaUtenti.IntegralHeight"), Boolean)
         Me.ListaUtenti.ItemHeight = CType(resources.GetObject("ListaUtenti.ItemHeight"), Integer)
         Me.ListaUtenti.Location = CType(resources.GetObject("ListaUtenti.Location"), System.Drawing.Point)
         Me.ListaUtenti.Name = "ListaUtenti"
         Me.ListaUtenti.RightToLeft = CType(resources.GetObject("ListaUtenti.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.ListaUtenti.ScrollAlwaysVisible = CBool(resources.GetObject("ListaUtenti.ScrollAlwaysVisible"))
+        Me.ListaUtenti.ScrollAlwaysVisible = CType(resources.GetObject("ListaUtenti.ScrollAlwaysVisible"), Boolean)
         Me.ListaUtenti.Size = CType(resources.GetObject("ListaUtenti.Size"), System.Drawing.Size)
         Me.ListaUtenti.TabIndex = CType(resources.GetObject("ListaUtenti.TabIndex"), Integer)
-        Me.ListaUtenti.Visible = CBool(resources.GetObject("ListaUtenti.Visible"))
+        Me.ListaUtenti.Visible = CType(resources.GetObject("ListaUtenti.Visible"), Boolean)
         '
         'GroupBox2
         '
@@ -281,7 +281,7 @@ Partial Public Class Form1
         Me.GroupBox2.BackgroundImage = CType(resources.GetObject("GroupBox2.BackgroundImage"), System.Drawing.Image)
         Me.GroupBox2.Controls.Add(Me.ListaNewsletter)
         Me.GroupBox2.Dock = CType(resources.GetObject("GroupBox2.Dock"), System.Windows.Forms.DockStyle)
-        Me.GroupBox2.Enabled = CBool(resources.GetObject("GroupBox2.Enabled"))
+        Me.GroupBox2.Enabled = CType(resources.GetObject("GroupBox2.Enabled"), Boolean)
         Me.GroupBox2.Font = CType(resources.GetObject("GroupBox2.Font"), System.Drawing.Font)
         Me.GroupBox2.ImeMode = CType(resources.GetObject("GroupBox2.ImeMode"), System.Windows.Forms.ImeMode)
         Me.GroupBox2.Location = CType(resources.GetObject("GroupBox2.Location"), System.Drawing.Point)
@@ -291,7 +291,7 @@ Partial Public Class Form1
         Me.GroupBox2.TabIndex = CType(resources.GetObject("GroupBox2.TabIndex"), Integer)
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = resources.GetString("GroupBox2.Text")
-        Me.GroupBox2.Visible = CBool(resources.GetObject("GroupBox2.Visible"))
+        Me.GroupBox2.Visible = CType(resources.GetObject("GroupBox2.Visible"), Boolean)
         '
         'ListaNewsletter
         '
@@ -301,20 +301,20 @@ Partial Public Class Form1
         Me.ListaNewsletter.BackgroundImage = CType(resources.GetObject("ListaNewsletter.BackgroundImage"), System.Drawing.Image)
         Me.ListaNewsletter.ColumnWidth = CType(resources.GetObject("ListaNewsletter.ColumnWidth"), Integer)
         Me.ListaNewsletter.Dock = CType(resources.GetObject("ListaNewsletter.Dock"), System.Windows.Forms.DockStyle)
-        Me.ListaNewsletter.Enabled = CBool(resources.GetObject("ListaNewsletter.Enabled"))
+        Me.ListaNewsletter.Enabled = CType(resources.GetObject("ListaNewsletter.Enabled"), Boolean)
         Me.ListaNewsletter.Font = CType(resources.GetObject("ListaNewsletter.Font"), System.Drawing.Font)
         Me.ListaNewsletter.HorizontalExtent = CType(resources.GetObject("ListaNewsletter.HorizontalExtent"), Integer)
-        Me.ListaNewsletter.HorizontalScrollbar = CBool(resources.GetObject("ListaNewsletter.HorizontalScrollbar"))
+        Me.ListaNewsletter.HorizontalScrollbar = CType(resources.GetObject("ListaNewsletter.HorizontalScrollbar"), Boolean)
         Me.ListaNewsletter.ImeMode = CType(resources.GetObject("ListaNewsletter.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.ListaNewsletter.IntegralHeight = CBool(resources.GetObject("ListaNewsletter.IntegralHeight"))
+        Me.ListaNewsletter.IntegralHeight = CType(resources.GetObject("ListaNewsletter.IntegralHeight"), Boolean)
         Me.ListaNewsletter.ItemHeight = CType(resources.GetObject("ListaNewsletter.ItemHeight"), Integer)
         Me.ListaNewsletter.Location = CType(resources.GetObject("ListaNewsletter.Location"), System.Drawing.Point)
         Me.ListaNewsletter.Name = "ListaNewsletter"
         Me.ListaNewsletter.RightToLeft = CType(resources.GetObject("ListaNewsletter.RightToLeft"), System.Windows.Forms.RightToLeft)
-        Me.ListaNewsletter.ScrollAlwaysVisible = CBool(resources.GetObject("ListaNewsletter.ScrollAlwaysVisible"))
+        Me.ListaNewsletter.ScrollAlwaysVisible = CType(resources.GetObject("ListaNewsletter.ScrollAlwaysVisible"), Boolean)
         Me.ListaNewsletter.Size = CType(resources.GetObject("ListaNewsletter.Size"), System.Drawing.Size)
         Me.ListaNewsletter.TabIndex = CType(resources.GetObject("ListaNewsletter.TabIndex"), Integer)
-        Me.ListaNewsletter.Visible = CBool(resources.GetObject("ListaNewsletter.Visible"))
+        Me.ListaNewsletter.Visible = CType(resources.GetObject("ListaNewsletter.Visible"), Boolean)
         '
         'MainMenu1
         '
@@ -323,88 +323,88 @@ Partial Public Class Form1
         '
         'MenuItem1
         '
-        Me.MenuItem1.Enabled = CBool(resources.GetObject("MenuItem1.Enabled"))
+        Me.MenuItem1.Enabled = CType(resources.GetObject("MenuItem1.Enabled"), Boolean)
         Me.MenuItem1.Index = 0
         Me.MenuItem1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem5, Me.MenuItem6})
         Me.MenuItem1.Shortcut = CType(resources.GetObject("MenuItem1.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem1.ShowShortcut = CBool(resources.GetObject("MenuItem1.ShowShortcut"))
+        Me.MenuItem1.ShowShortcut = CType(resources.GetObject("MenuItem1.ShowShortcut"), Boolean)
         Me.MenuItem1.Text = resources.GetString("MenuItem1.Text")
-        Me.MenuItem1.Visible = CBool(resources.GetObject("MenuItem1.Visible"))
+        Me.MenuItem1.Visible = CType(resources.GetObject("MenuItem1.Visible"), Boolean)
         '
         'MenuItem5
         '
-        Me.MenuItem5.Enabled = CBool(resources.GetObject("MenuItem5.Enabled"))
+        Me.MenuItem5.Enabled = CType(resources.GetObject("MenuItem5.Enabled"), Boolean)
         Me.MenuItem5.Index = 0
         Me.MenuItem5.Shortcut = CType(resources.GetObject("MenuItem5.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem5.ShowShortcut = CBool(resources.GetObject("MenuItem5.ShowShortcut"))
+        Me.MenuItem5.ShowShortcut = CType(resources.GetObject("MenuItem5.ShowShortcut"), Boolean)
         Me.MenuItem5.Text = resources.GetString("MenuItem5.Text")
-        Me.MenuItem5.Visible = CBool(resources.GetObject("MenuItem5.Visible"))
+        Me.MenuItem5.Visible = CType(resources.GetObject("MenuItem5.Visible"), Boolean)
         '
         'MenuItem6
         '
-        Me.MenuItem6.Enabled = CBool(resources.GetObject("MenuItem6.Enabled"))
+        Me.MenuItem6.Enabled = CType(resources.GetObject("MenuItem6.Enabled"), Boolean)
         Me.MenuItem6.Index = 1
         Me.MenuItem6.Shortcut = CType(resources.GetObject("MenuItem6.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem6.ShowShortcut = CBool(resources.GetObject("MenuItem6.ShowShortcut"))
+        Me.MenuItem6.ShowShortcut = CType(resources.GetObject("MenuItem6.ShowShortcut"), Boolean)
         Me.MenuItem6.Text = resources.GetString("MenuItem6.Text")
-        Me.MenuItem6.Visible = CBool(resources.GetObject("MenuItem6.Visible"))
+        Me.MenuItem6.Visible = CType(resources.GetObject("MenuItem6.Visible"), Boolean)
         '
         'MenuItem2
         '
-        Me.MenuItem2.Enabled = CBool(resources.GetObject("MenuItem2.Enabled"))
+        Me.MenuItem2.Enabled = CType(resources.GetObject("MenuItem2.Enabled"), Boolean)
         Me.MenuItem2.Index = 1
         Me.MenuItem2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem3, Me.MenuItem4})
         Me.MenuItem2.Shortcut = CType(resources.GetObject("MenuItem2.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem2.ShowShortcut = CBool(resources.GetObject("MenuItem2.ShowShortcut"))
+        Me.MenuItem2.ShowShortcut = CType(resources.GetObject("MenuItem2.ShowShortcut"), Boolean)
         Me.MenuItem2.Text = resources.GetString("MenuItem2.Text")
-        Me.MenuItem2.Visible = CBool(resources.GetObject("MenuItem2.Visible"))
+        Me.MenuItem2.Visible = CType(resources.GetObject("MenuItem2.Visible"), Boolean)
         '
         'MenuItem3
         '
         Me.MenuItem3.Checked = True
-        Me.MenuItem3.Enabled = CBool(resources.GetObject("MenuItem3.Enabled"))
+        Me.MenuItem3.Enabled = CType(resources.GetObject("MenuItem3.Enabled"), Boolean)
         Me.MenuItem3.Index = 0
         Me.MenuItem3.Shortcut = CType(resources.GetObject("MenuItem3.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem3.ShowShortcut = CBool(resources.GetObject("MenuItem3.ShowShortcut"))
+        Me.MenuItem3.ShowShortcut = CType(resources.GetObject("MenuItem3.ShowShortcut"), Boolean)
         Me.MenuItem3.Text = resources.GetString("MenuItem3.Text")
-        Me.MenuItem3.Visible = CBool(resources.GetObject("MenuItem3.Visible"))
+        Me.MenuItem3.Visible = CType(resources.GetObject("MenuItem3.Visible"), Boolean)
         '
         'MenuItem4
         '
-        Me.MenuItem4.Enabled = CBool(resources.GetObject("MenuItem4.Enabled"))
+        Me.MenuItem4.Enabled = CType(resources.GetObject("MenuItem4.Enabled"), Boolean)
         Me.MenuItem4.Index = 1
         Me.MenuItem4.Shortcut = CType(resources.GetObject("MenuItem4.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem4.ShowShortcut = CBool(resources.GetObject("MenuItem4.ShowShortcut"))
+        Me.MenuItem4.ShowShortcut = CType(resources.GetObject("MenuItem4.ShowShortcut"), Boolean)
         Me.MenuItem4.Text = resources.GetString("MenuItem4.Text")
-        Me.MenuItem4.Visible = CBool(resources.GetObject("MenuItem4.Visible"))
+        Me.MenuItem4.Visible = CType(resources.GetObject("MenuItem4.Visible"), Boolean)
         '
         'MenuItem7
         '
-        Me.MenuItem7.Enabled = CBool(resources.GetObject("MenuItem7.Enabled"))
+        Me.MenuItem7.Enabled = CType(resources.GetObject("MenuItem7.Enabled"), Boolean)
         Me.MenuItem7.Index = 2
         Me.MenuItem7.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem9, Me.MenuItem10})
         Me.MenuItem7.Shortcut = CType(resources.GetObject("MenuItem7.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem7.ShowShortcut = CBool(resources.GetObject("MenuItem7.ShowShortcut"))
+        Me.MenuItem7.ShowShortcut = CType(resources.GetObject("MenuItem7.ShowShortcut"), Boolean)
         Me.MenuItem7.Text = resources.GetString("MenuItem7.Text")
-        Me.MenuItem7.Visible = CBool(resources.GetObject("MenuItem7.Visible"))
+        Me.MenuItem7.Visible = CType(resources.GetObject("MenuItem7.Visible"), Boolean)
         '
         'MenuItem9
         '
-        Me.MenuItem9.Enabled = CBool(resources.GetObject("MenuItem9.Enabled"))
+        Me.MenuItem9.Enabled = CType(resources.GetObject("MenuItem9.Enabled"), Boolean)
         Me.MenuItem9.Index = 0
         Me.MenuItem9.Shortcut = CType(resources.GetObject("MenuItem9.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem9.ShowShortcut = CBool(resources.GetObject("MenuItem9.ShowShortcut"))
+        Me.MenuItem9.ShowShortcut = CType(resources.GetObject("MenuItem9.ShowShortcut"), Boolean)
         Me.MenuItem9.Text = resources.GetString("MenuItem9.Text")
-        Me.MenuItem9.Visible = CBool(resources.GetObject("MenuItem9.Visible"))
+        Me.MenuItem9.Visible = CType(resources.GetObject("MenuItem9.Visible"), Boolean)
         '
         'MenuItem10
         '
-        Me.MenuItem10.Enabled = CBool(resources.GetObject("MenuItem10.Enabled"))
+        Me.MenuItem10.Enabled = CType(resources.GetObject("MenuItem10.Enabled"), Boolean)
         Me.MenuItem10.Index = 1
         Me.MenuItem10.Shortcut = CType(resources.GetObject("MenuItem10.Shortcut"), System.Windows.Forms.Shortcut)
-        Me.MenuItem10.ShowShortcut = CBool(resources.GetObject("MenuItem10.ShowShortcut"))
+        Me.MenuItem10.ShowShortcut = CType(resources.GetObject("MenuItem10.ShowShortcut"), Boolean)
         Me.MenuItem10.Text = resources.GetString("MenuItem10.Text")
-        Me.MenuItem10.Visible = CBool(resources.GetObject("MenuItem10.Visible"))
+        Me.MenuItem10.Visible = CType(resources.GetObject("MenuItem10.Visible"), Boolean)
         '
         'TabControl1
         '
@@ -420,7 +420,7 @@ Partial Public Class Form1
         Me.TabControl1.Controls.Add(Me.TabPage3)
         Me.TabControl1.Controls.Add(Me.TabPage5)
         Me.TabControl1.Dock = CType(resources.GetObject("TabControl1.Dock"), System.Windows.Forms.DockStyle)
-        Me.TabControl1.Enabled = CBool(resources.GetObject("TabControl1.Enabled"))
+        Me.TabControl1.Enabled = CType(resources.GetObject("TabControl1.Enabled"), Boolean)
         Me.TabControl1.Font = CType(resources.GetObject("TabControl1.Font"), System.Drawing.Font)
         Me.TabControl1.ImeMode = CType(resources.GetObject("TabControl1.ImeMode"), System.Windows.Forms.ImeMode)
         Me.TabControl1.ItemSize = CType(resources.GetObject("TabControl1.ItemSize"), System.Drawing.Size)
@@ -429,18 +429,18 @@ Partial Public Class Form1
         Me.TabControl1.Padding = CType(resources.GetObject("TabControl1.Padding"), System.Drawing.Point)
         Me.TabControl1.RightToLeft = CType(resources.GetObject("TabControl1.RightToLeft"), System.Windows.Forms.RightToLeft)
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.ShowToolTips = CBool(resources.GetObject("TabControl1.ShowToolTips"))
+        Me.TabControl1.ShowToolTips = CType(resources.GetObject("TabControl1.ShowToolTips"), Boolean)
         Me.TabControl1.Size = CType(resources.GetObject("TabControl1.Size"), System.Drawing.Size)
         Me.TabControl1.TabIndex = CType(resources.GetObject("TabControl1.TabIndex"), Integer)
         Me.TabControl1.Text = resources.GetString("TabControl1.Text")
-        Me.TabControl1.Visible = CBool(resources.GetObject("TabControl1.Visible"))
+        Me.TabControl1.Visible = CType(resources.GetObject("TabControl1.Visible"), Boolean)
         '
         'TabPage2
         '
         Me.TabPage2.AccessibleDescription = resources.GetString("TabPage2.AccessibleDescription")
         Me.TabPage2.AccessibleName = resources.GetString("TabPage2.AccessibleName")
         Me.TabPage2.Anchor = CType(resources.GetObject("TabPage2.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.TabPage2.AutoScroll = CBool(resources.GetObject("TabPage2.AutoScroll"))
+        Me.TabPage2.AutoScroll = CType(resources.GetObject("TabPage2.AutoScroll"), Boolean)
         Me.TabPage2.AutoScrollMargin = CType(resources.GetObject("TabPage2.AutoScrollMargin"), System.Drawing.Size)
         Me.TabPage2.AutoScrollMinSize = CType(resources.GetObject("TabPage2.AutoScrollMinSize"), System.Drawing.Size)
         Me.TabPage2.BackgroundImage = CType(resources.GetObject("TabPage2.BackgroundImage"), System.Drawing.Image)
@@ -460,7 +460,7 @@ Partial Public Class Form1
         Me.TabPage2.Controls.Add(Me.Label10)
         Me.TabPage2.Controls.Add(Me.Label9)
         Me.TabPage2.Dock = CType(resources.GetObject("TabPage2.Dock"), System.Windows.Forms.DockStyle)
-        Me.TabPage2.Enabled = CBool(resources.GetObject("TabPage2.Enabled"))
+        Me.TabPage2.Enabled = CType(resources.GetObject("TabPage2.Enabled"), Boolean)
         Me.TabPage2.Font = CType(resources.GetObject("TabPage2.Font"), System.Drawing.Font)
         Me.TabPage2.ImageIndex = CType(resources.GetObject("TabPage2.ImageIndex"), Integer)
         Me.TabPage2.ImeMode = CType(resources.GetObject("TabPage2.ImeMode"), System.Windows.Forms.ImeMode)
@@ -471,23 +471,23 @@ Partial Public Class Form1
         Me.TabPage2.TabIndex = CType(resources.GetObject("TabPage2.TabIndex"), Integer)
         Me.TabPage2.Text = resources.GetString("TabPage2.Text")
         Me.TabPage2.ToolTipText = resources.GetString("TabPage2.ToolTipText")
-        Me.TabPage2.Visible = CBool(resources.GetObject("TabPage2.Visible"))
+        Me.TabPage2.Visible = CType(resources.GetObject("TabPage2.Visible"), Boolean)
         '
         'nws_messaggio
         '
         Me.nws_messaggio.AccessibleDescription = resources.GetString("nws_messaggio.AccessibleDescription")
         Me.nws_messaggio.AccessibleName = resources.GetString("nws_messaggio.AccessibleName")
         Me.nws_messaggio.Anchor = CType(resources.GetObject("nws_messaggio.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.nws_messaggio.AutoSize = CBool(resources.GetObject("nws_messaggio.AutoSize"))
+        Me.nws_messaggio.AutoSize = CType(resources.GetObject("nws_messaggio.AutoSize"), Boolean)
         Me.nws_messaggio.BackgroundImage = CType(resources.GetObject("nws_messaggio.BackgroundImage"), System.Drawing.Image)
         Me.nws_messaggio.BulletIndent = CType(resources.GetObject("nws_messaggio.BulletIndent"), Integer)
         Me.nws_messaggio.Dock = CType(resources.GetObject("nws_messaggio.Dock"), System.Windows.Forms.DockStyle)
-        Me.nws_messaggio.Enabled = CBool(resources.GetObject("nws_messaggio.Enabled"))
+        Me.nws_messaggio.Enabled = CType(resources.GetObject("nws_messaggio.Enabled"), Boolean)
         Me.nws_messaggio.Font = CType(resources.GetObject("nws_messaggio.Font"), System.Drawing.Font)
         Me.nws_messaggio.ImeMode = CType(resources.GetObject("nws_messaggio.ImeMode"), System.Windows.Forms.ImeMode)
         Me.nws_messaggio.Location = CType(resources.GetObject("nws_messaggio.Location"), System.Drawing.Point)
         Me.nws_messaggio.MaxLength = CType(resources.GetObject("nws_messaggio.MaxLength"), Integer)
-        Me.nws_messaggio.Multiline = CBool(resources.GetObject("nws_messaggio.Multiline"))
+        Me.nws_messaggio.Multiline = CType(resources.GetObject("nws_messaggio.Multiline"), Boolean)
         Me.nws_messaggio.Name = "nws_messaggio"
         Me.nws_messaggio.RightMargin = CType(resources.GetObject("nws_messaggio.RightMargin"), Integer)
         Me.nws_messaggio.RightToLeft = CType(resources.GetObject("nws_messaggio.RightToLeft"), System.Windows.Forms.RightToLeft)
@@ -495,8 +495,8 @@ Partial Public Class Form1
         Me.nws_messaggio.Size = CType(resources.GetObject("nws_messaggio.Size"), System.Drawing.Size)
         Me.nws_messaggio.TabIndex = CType(resources.GetObject("nws_messaggio.TabIndex"), Integer)
         Me.nws_messaggio.Text = resources.GetString("nws_messaggio.Text")
-        Me.nws_messaggio.Visible = CBool(resources.GetObject("nws_messaggio.Visible"))
-        Me.nws_messaggio.WordWrap = CBool(resources.GetObject("nws_messaggio.WordWrap"))
+        Me.nws_messaggio.Visible = CType(resources.GetObject("nws_messaggio.Visible"), Boolean)
+        Me.nws_messaggio.WordWrap = CType(resources.GetObject("nws_messaggio.WordWrap"), Boolean)
         Me.nws_messaggio.ZoomFactor = CType(resources.GetObject("nws_messaggio.ZoomFactor"), Single)
         '
         'Button7
@@ -506,7 +506,7 @@ Partial Public Class Form1
         Me.Button7.Anchor = CType(resources.GetObject("Button7.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.Button7.BackgroundImage = CType(resources.GetObject("Button7.BackgroundImage"), System.Drawing.Image)
         Me.Button7.Dock = CType(resources.GetObject("Button7.Dock"), System.Windows.Forms.DockStyle)
-        Me.Button7.Enabled = CBool(resources.GetObject("Button7.Enabled"))
+        Me.Button7.Enabled = CType(resources.GetObject("Button7.Enabled"), Boolean)
         Me.Button7.FlatStyle = CType(resources.GetObject("Button7.FlatStyle"), System.Windows.Forms.FlatStyle)
         Me.Button7.Font = CType(resources.GetObject("Button7.Font"), System.Drawing.Font)
         Me.Button7.Image = CType(resources.GetObject("Button7.Image"), System.Drawing.Image)
@@ -520,16 +520,16 @@ Partial Public Class Form1
         Me.Button7.TabIndex = CType(resources.GetObject("Button7.TabIndex"), Integer)
         Me.Button7.Text = resources.GetString("Button7.Text")
         Me.Button7.TextAlign = CType(resources.GetObject("Button7.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Button7.Visible = CBool(resources.GetObject("Button7.Visible"))
+        Me.Button7.Visible = CType(resources.GetObject("Button7.Visible"), Boolean)
         '
         'Label11
         '
         Me.Label11.AccessibleDescription = resources.GetString("Label11.AccessibleDescription")
         Me.Label11.AccessibleName = resources.GetString("Label11.AccessibleName")
         Me.Label11.Anchor = CType(resources.GetObject("Label11.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.Label11.AutoSize = CBool(resources.GetObject("Label11.AutoSize"))
+        Me.Label11.AutoSize = CType(resources.GetObject("Label11.AutoSize"), Boolean)
         Me.Label11.Dock = CType(resources.GetObject("Label11.Dock"), System.Windows.Forms.DockStyle)
-        Me.Label11.Enabled = CBool(resources.GetObject("Label11.Enabled"))
+        Me.Label11.Enabled = CType(resources.GetObject("Label11.Enabled"), Boolean)
         Me.Label11.Font = CType(resources.GetObject("Label11.Font"), System.Drawing.Font)
         Me.Label11.Image = CType(resources.GetObject("Label11.Image"), System.Drawing.Image)
         Me.Label11.ImageAlign = CType(resources.GetObject("Label11.ImageAlign"), System.Drawing.ContentAlignment)
@@ -542,7 +542,7 @@ Partial Public Class Form1
         Me.Label11.TabIndex = CType(resources.GetObject("Label11.TabIndex"), Integer)
         Me.Label11.Text = resources.GetString("Label11.Text")
         Me.Label11.TextAlign = CType(resources.GetObject("Label11.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Label11.Visible = CBool(resources.GetObject("Label11.Visible"))
+        Me.Label11.Visible = CType(resources.GetObject("Label11.Visible"), Boolean)
         '
         'Button6
         '
@@ -551,7 +551,7 @@ Partial Public Class Form1
         Me.Button6.Anchor = CType(resources.GetObject("Button6.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.Button6.BackgroundImage = CType(resources.GetObject("Button6.BackgroundImage"), System.Drawing.Image)
         Me.Button6.Dock = CType(resources.GetObject("Button6.Dock"), System.Windows.Forms.DockStyle)
-        Me.Button6.Enabled = CBool(resources.GetObject("Button6.Enabled"))
+        Me.Button6.Enabled = CType(resources.GetObject("Button6.Enabled"), Boolean)
         Me.Button6.FlatStyle = CType(resources.GetObject("Button6.FlatStyle"), System.Windows.Forms.FlatStyle)
         Me.Button6.Font = CType(resources.GetObject("Button6.Font"), System.Drawing.Font)
         Me.Button6.Image = CType(resources.GetObject("Button6.Image"), System.Drawing.Image)
@@ -565,22 +565,22 @@ Partial Public Class Form1
         Me.Button6.TabIndex = CType(resources.GetObject("Button6.TabIndex"), Integer)
         Me.Button6.Text = resources.GetString("Button6.Text")
         Me.Button6.TextAlign = CType(resources.GetObject("Button6.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Button6.Visible = CBool(resources.GetObject("Button6.Visible"))
+        Me.Button6.Visible = CType(resources.GetObject("Button6.Visible"), Boolean)
         '
         'nws_id
         '
         Me.nws_id.AccessibleDescription = resources.GetString("nws_id.AccessibleDescription")
         Me.nws_id.AccessibleName = resources.GetString("nws_id.AccessibleName")
         Me.nws_id.Anchor = CType(resources.GetObject("nws_id.Anchor"), System.Windows.Forms.AnchorStyles)
-        Me.nws_id.AutoSize = CBool(resources.GetObject("nws_id.AutoSize"))
+        Me.nws_id.AutoSize = CType(resources.GetObject("nws_id.AutoSize"), Boolean)
         Me.nws_id.BackgroundImage = CType(resources.GetObject("nws_id.BackgroundImage"), System.Drawing.Image)
         Me.nws_id.Dock = CType(resources.GetObject("nws_id.Dock"), System.Windows.Forms.DockStyle)
-        Me.nws_id.Enabled = CBool(resources.GetObject("nws_id.Enabled"))
+        Me.nws_id.Enabled = CType(resources.GetObject("nws_id.Enabled"), Boolean)
         Me.nws_id.Font = CType(resources.GetObject("nws_id.Font"), System.Drawing.Font)
         Me.nws_id.ImeMode = CType(resources.GetObject("nws_id.ImeMode"), System.Windows.Forms.ImeMode)
         Me.nws_id.Location = CType(resources.GetObject("nws_id.Location"), System.Drawing.Point)
         Me.nws_id.MaxLength = CType(resources.GetObject("nws_id.MaxLength"), Integer)
-        Me.nws_id.Multiline = CBool(resources.GetObject("nws_id.Multiline"))
+        Me.nws_id.Multiline = CType(resources.GetObject("nws_id.Multiline"), Boolean)
         Me.nws_id.Name = "nws_id"
         Me.nws_id.PasswordChar = CType(resources.GetObject("nws_id.PasswordChar"), Char)
         Me.nws_id.RightToLeft = CType(resources.GetObject("nws_id.RightToLeft"), System.Windows.Forms.RightToLeft)
@@ -589,8 +589,8 @@ Partial Public Class Form1
         Me.nws_id.TabIndex = CType(resources.GetObject("nws_id.TabIndex"), Integer)
         Me.nws_id.Text = resources.GetString("nws_id.Text")
         Me.nws_id.TextAlign = CType(resources.GetObject("nws_id.TextAlign"), System.Windows.Forms.HorizontalAlignment)
-        Me.nws_id.Visible = CBool(resources.GetObject("nws_id.Visible"))
-        Me.nws_id.WordWrap = CBool(resources.GetObject("nws_id.WordWrap"))
+        Me.nws_id.Visible = CType(resources.GetObject("nws_id.Visible"), Boolean)
+        Me.nws_id.WordWrap = CType(resources.GetObject("nws_id.WordWrap"), Boolean)
         '
         'Button5
         '
@@ -599,7 +599,7 @@ Partial Public Class Form1
         Me.Button5.Anchor = CType(resources.GetObject("Button5.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.Button5.BackgroundImage = CType(resources.GetObject("Button5.BackgroundImage"), System.Drawing.Image)
         Me.Button5.Dock = CType(resources.GetObject("Button5.Dock"), System.Windows.Forms.DockStyle)
-        Me.Button5.Enabled = CBool(resources.GetObject("Button5.Enabled"))
+        Me.Button5.Enabled = CType(resources.GetObject("Button5.Enabled"), Boolean)
         Me.Button5.FlatStyle = CType(resources.GetObject("Button5.FlatStyle"), System.Windows.Forms.FlatStyle)
         Me.Button5.Font = CType(resources.GetObject("Button5.Font"), System.Drawing.Font)
         Me.Button5.Image = CType(resources.GetObject("Button5.Image"), System.Drawing.Image)
@@ -613,7 +613,7 @@ Partial Public Class Form1
         Me.Button5.TabIndex = CType(resources.GetObject("Button5.TabIndex"), Integer)
         Me.Button5.Text = resources.GetString("Button5.Text")
         Me.Button5.TextAlign = CType(resources.GetObject("Button5.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Button5.Visible = CBool(resources.GetObject("Button5.Visible"))
+        Me.Button5.Visible = CType(resources.GetObject("Button5.Visible"), Boolean)
         '
         'Button2
         '
@@ -622,7 +622,7 @@ Partial Public Class Form1
         Me.Button2.Anchor = CType(resources.GetObject("Button2.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.Button2.BackgroundImage = CType(resources.GetObject("Button2.BackgroundImage"), System.Drawing.Image)
         Me.Button2.Dock = CType(resources.GetObject("Button2.Dock"), System.Windows.Forms.DockStyle)
-        Me.Button2.Enabled = CBool(resources.GetObject("Button2.Enabled"))
+        Me.Button2.Enabled = CType(resources.GetObject("Button2.Enabled"), Boolean)
         Me.Button2.FlatStyle = CType(resources.GetObject("Button2.FlatStyle"), System.Windows.Forms.FlatStyle)
         Me.Button2.Font = CType(resources.GetObject("Button2.Font"), System.Drawing.Font)
         Me.Button2.Image = CType(resources.GetObject("Button2.Image"), System.Drawing.Image)
@@ -636,7 +636,7 @@ Partial Public Class Form1
         Me.Button2.TabIndex = CType(resources.GetObject("Button2.TabIndex"), Integer)
         Me.Button2.Text = resources.GetString("Button2.Text")
         Me.Button2.TextAlign = CType(resources.GetObject("Button2.TextAlign"), System.Drawing.ContentAlignment)
-        Me.Button2.Visible = CBool(resources.GetObject("Button2.Visible"))
+        Me.Button2.Visible = CType(resources.GetObject("Button2.Visible"), Boolean)
         '
         'Button4
         '
